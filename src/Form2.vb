@@ -7,13 +7,10 @@ Public Class Form2
 
     End Sub
 
-    ''' <summary>
-    ''' The result replaces the typed serial, so clicking again checks the message text and reports
-    ''' a wrong serial.
-    ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If TextBox1.Text = "AX29W-FRY41-MD5H7-86HQP" Then
             TextBox1.Text = " Success, Registered, Thank you."
+            Button1.Enabled = False
         Else
             TextBox1.Text = "Wrong Serial Number !"
         End If
